@@ -76,7 +76,7 @@ Partial Public Class Form1
             splitstrings = line.Split(New [Char]() {","c})
 
 
-            splitstrings(4) = splitstrings(4).Replace("-", ", ")
+            splitstrings(4) = splitstrings(4).Replace(SimpleCrypt("-"), SimpleCrypt(", "))
 
             lista.Rows.Add(SimpleCrypt(splitstrings(0)), SimpleCrypt(splitstrings(1)), SimpleCrypt(splitstrings(2)), SimpleCrypt(splitstrings(3)), SimpleCrypt(splitstrings(4)))
 
@@ -133,7 +133,7 @@ Partial Public Class Form1
             sstring = sstring.Replace("á", "a")
 
             If LCase(verifica).Contains(LCase(sstring)) Then
-                splitstrings(4) = splitstrings(4).Replace("-", ", ")
+                splitstrings(4) = splitstrings(4).Replace(SimpleCrypt("-"), SimpleCrypt(", "))
                 lista.Rows.Add(SimpleCrypt(splitstrings(0)), SimpleCrypt(splitstrings(1)), SimpleCrypt(splitstrings(2)), SimpleCrypt(splitstrings(3)), SimpleCrypt(splitstrings(4)))
             End If
 
@@ -177,7 +177,7 @@ Partial Public Class Form1
         For Each line In lines
             splitstrings = line.Split(New [Char]() {","c})
 
-            splitstrings(4) = splitstrings(4).Replace("-", ", ")
+            splitstrings(4) = splitstrings(4).Replace(SimpleCrypt("-"), SimpleCrypt(", "))
             favoritos.Rows.Add(SimpleCrypt(splitstrings(0)), SimpleCrypt(splitstrings(1)), SimpleCrypt(splitstrings(2)), SimpleCrypt(splitstrings(3)), SimpleCrypt(splitstrings(4)))
         Next
 
@@ -257,10 +257,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub mainForm_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
-
+        'Minimizado vai para a tray
+        If WindowState = FormWindowState.Minimized Then
+            Visible = False
+            NotifyIcon1.Visible = True
+        End If
     End Sub
 
-    Private Sub NotifyIcon1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseClick
+    Private Sub NotifyIcon1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseClick, NotifyIcon1.MouseDoubleClick
         NotifyIcon1.Visible = False
         Visible = True
         WindowState = FormWindowState.Normal
@@ -551,7 +555,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btn_moremp3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_moremp3.Click
+    Private Sub btn_moremp3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_moremp3.Click, ToolStripMenuItem8.Click
         baixamusica()
     End Sub
 
@@ -568,10 +572,177 @@ Partial Public Class Form1
         getsong(Mystring, nameurlstr, Myurlstr)
     End Sub
 
-    Private Sub mp3list_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles mp3list.DoubleClick
+    Private Sub mp3list_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles mp3list.DoubleClick, ToolStripMenuItem7.Click
         ' Ignores a double-click while the MP3 list is empty.
         If mp3list.RowCount = 0 Then Exit Sub
         play3()
+    End Sub
+
+    'Le uma pagina de resultados e junta uma linha por musica: N., artista, musica e o URL
+    Sub getHtml(ByVal url As String)
+        Dim wc As New System.Net.WebClient
+        Dim html As String = wc.DownloadString(url)
+        For Each m As RegularExpressions.Match In RegularExpressions.Regex.Matches(html, "<a class=""mp3"" href=""([^""]*)"">(.*?) - (.*?)</a>")
+            mp3list.Rows.Add(numero, System.Net.WebUtility.HtmlDecode(m.Groups(2).Value), System.Net.WebUtility.HtmlDecode(m.Groups(3).Value), m.Groups(1).Value)
+            numero = numero + 1
+        Next
+        lbl_songfound.Text = "Songs found: " & mp3list.Rows.Count
+        memu_mp3.Enabled = mp3list.Rows.Count > 0
+    End Sub
+
+    'Guarda a musica na pasta Songs; o client so faz um pedido de cada vez
+    Sub getsong(ByVal url As String, ByVal artista As String, ByVal musica As String)
+        If downloadstatus = 1 Then
+            MsgBox("Please wait until the song being saved is finished.")
+            Exit Sub
+        End If
+        Directory.CreateDirectory(Application.StartupPath & "\Songs")
+        savebox.Visible = True
+        lblsaving.Text = artista & " - " & musica
+        lblstatus.Text = "Saving..."
+        pbProgress.Value = 0
+        lblPerc.Text = "0%"
+        bntcancel.Enabled = True
+        downloadstatus = 1
+        client.DownloadFileAsync(New Uri(url), Application.StartupPath & "\Songs\" & artista & " - " & musica & ".mp3")
+    End Sub
+
+    Private Sub client_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)
+        pbProgress.Value = e.ProgressPercentage
+        lblPerc.Text = e.ProgressPercentage & "%"
+    End Sub
+
+    Private Sub client_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+        downloadstatus = 0
+        bntcancel.Enabled = False
+        If e.Cancelled Then
+            lblstatus.Text = "Cancelled"
+        ElseIf e.Error IsNot Nothing Then
+            lblstatus.Text = "Error: " & e.Error.Message
+        Else
+            lblstatus.Text = "Saved"
+            pbProgress.Value = 100
+            lblPerc.Text = "100%"
+        End If
+    End Sub
+
+    Private Sub bntcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bntcancel.Click
+        client.CancelAsync()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Directory.CreateDirectory(Application.StartupPath & "\Songs")
+        Process.Start(Application.StartupPath & "\Songs")
+    End Sub
+
+    'Mostra o estado do player: 1 parado, 2 pausa, 3 a tocar, 6 a carregar, 8 fim
+    Private Sub mp_PlayStateChange(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_PlayStateChangeEvent) Handles mp.PlayStateChange
+        Select Case e.newState
+            Case 1
+                lbl_mpstatus.Text = "Stoped"
+            Case 2
+                lbl_mpstatus.Text = "Paused"
+            Case 3
+                lbl_mpstatus.Text = "Playing"
+            Case 6
+                lbl_mpstatus.Text = "Buffering"
+            Case 8
+                lbl_mpstatus.Text = "Ended"
+        End Select
+        If e.newState = 1 Then lbl_biterate.Text = "Stoped" Else lbl_biterate.Text = atocar
+        pic_bufering.Visible = (e.newState = 6)
+        pic_playing.Visible = (e.newState = 3)
+        If e.newState = 3 Or e.newState = 6 Then btn_stop.ImageIndex = 11 Else btn_stop.ImageIndex = 10
+        If e.newState = 2 Then btn_pause.ImageIndex = 13 Else btn_pause.ImageIndex = 12
+    End Sub
+
+    Private Sub btn_stop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_stop.Click
+        If mp.playState = 3 Or mp.playState = 6 Then
+            mp.Ctlcontrols.stop()
+        Else
+            mp.Ctlcontrols.play()
+        End If
+    End Sub
+
+    Private Sub btn_pause_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_pause.Click
+        If mp.playState = 2 Then
+            mp.Ctlcontrols.play()
+        Else
+            mp.Ctlcontrols.pause()
+        End If
+    End Sub
+
+    Private Sub brn_mute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles brn_mute.Click
+        mp.settings.mute = Not mp.settings.mute
+        If mp.settings.mute Then brn_mute.ImageIndex = 9 Else brn_mute.ImageIndex = 8
+    End Sub
+
+    'Musicas: a barra e o tempo seguem a posicao
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Dim total As Double = mp.currentMedia.duration
+        Dim actual As Double = mp.Ctlcontrols.currentPosition
+        If total > 0 Then seekbar.Value = Min(100, CInt(actual * 100 / total))
+        lbl_tempo.Text = tempo(actual) & " / " & tempo(total)
+    End Sub
+
+    Function tempo(ByVal segundos As Double) As String
+        tempo = Format(Int(segundos) \ 60, "00") & ":" & Format(Int(segundos) Mod 60, "00")
+    End Function
+
+    Private Sub pic_facebooklogo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic_facebooklogo.Click
+        Process.Start("http://www.facebook.example/notiloo")
+    End Sub
+
+    Private Sub pic_twitterlogo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic_twitterlogo.Click
+        Process.Start("http://twitter.example/notiloo")
+    End Sub
+
+    Private Sub pic_superdownloads_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic_superdownloads.Click
+        Process.Start("http://www.superdownloads.example/download/ytuber")
+    End Sub
+
+    Private Sub bnt_licence_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnt_licence.Click
+        Process.Start("http://www.fenmefen.example/notiloo/licence")
+    End Sub
+
+    Private Sub pic_paypal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic_paypal.Click
+        Process.Start("http://www.paypal.example/donate?business=notiloo@fenmefen.example&item_name=Notiloo")
+    End Sub
+
+    'Envia para o servidor dos reports com um WebClient proprio (o client pode estar a gravar)
+    Sub envia(ByVal url As String)
+        Dim wc As New System.Net.WebClient
+        wc.DownloadString(url)
+    End Sub
+
+    Private Sub btn_sendfeedback_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_sendfeedback.Click
+        If combo_subject.SelectedIndex = 0 Then
+            MsgBox("Please choose a subject.")
+            Exit Sub
+        End If
+        If txt_message.Text = "" Then
+            MsgBox("Please write a message.")
+            Exit Sub
+        End If
+        envia("http://www.radioreports.example/feedback.php?vnome=" & Uri.EscapeDataString(txt_name.Text) & "&vemail=" & Uri.EscapeDataString(txt_email.Text) _
+              & "&vassunto=" & Uri.EscapeDataString(combo_subject.SelectedItem.ToString) & "&vmensagem=" & Uri.EscapeDataString(txt_message.Text))
+        MsgBox("Thank you for your feedback!")
+    End Sub
+
+    Private Sub btn_newsletter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_newsletter.Click
+        envia("http://www.radioreports.example/newsletter.php?vnome=" & Uri.EscapeDataString(txt_namenewsletter.Text) & "&vemail=" & Uri.EscapeDataString(txt_newsletter.Text))
+        Dim ini As New IniFile(Application.StartupPath & "\radio.ini")
+        ini.WriteString("Settings", "Newsletter", "1")
+        btn_newsletter.Enabled = False
+        txt_namenewsletter.Enabled = False
+        txt_newsletter.Enabled = False
+        MsgBox("Thank you for subscribing!")
+    End Sub
+
+    Private Sub btn_tellafriend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_tellafriend.Click
+        envia("http://www.radioreports.example/tellafriend.php?vnome=" & Uri.EscapeDataString(txt_name2.Text) & "&vemail=" & Uri.EscapeDataString(txt_email2.Text) _
+              & "&vamigo=" & Uri.EscapeDataString(txt_friendname.Text) & "&vemailamigo=" & Uri.EscapeDataString(txt_friendemail.Text))
+        MsgBox("Thank you for recommending Notiloo Internet Radio!")
     End Sub
 
 End Class

@@ -67,6 +67,8 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        AddHandler client.DownloadProgressChanged, AddressOf client_DownloadProgressChanged
+        AddHandler client.DownloadFileCompleted, AddressOf client_DownloadFileCompleted
     End Sub
 
 End Class

@@ -100,7 +100,7 @@ Public Class splash
         source = source.Replace("<BODY>", "")
         source = source.Replace("</BODY>", "")
         source = source.Replace("</HTML>", "")
-        Dim startPos As Long
+        Dim startPos As Integer
         startPos = InStr(startPos + 1, source, "<TITLE>")
         Dim final As Long = InStr(startPos + 1, source, "</TITLE>")
         source = source.Remove(startPos - 1, final + 5)
