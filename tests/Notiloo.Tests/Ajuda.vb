@@ -10,6 +10,7 @@ Module Ajuda
     Public ReadOnly Browser As String = Path.Combine(Pasta, "xdg-open.log")
     Public Mensagens As New List(Of String)
     Public Resposta As DialogResult = DialogResult.OK
+    Public Proxy As String
     Private WithEvents relogio As Timer
 
     Sub New()
@@ -80,7 +81,8 @@ Module Ajuda
         livre.Stop()
         Dim p As Process = Process.Start(New ProcessStartInfo("mono", String.Join(" ", Path.Combine(Pasta, "StubServer.exe"), porta, versao, versaoEstacoes)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         p.StandardOutput.ReadLine()
-        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & porta)
+        Proxy = "http://127.0.0.1:" & porta
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy(Proxy)
         If File.Exists(Path.Combine(Pasta, "reports.log")) Then File.Delete(Path.Combine(Pasta, "reports.log"))
         Return p
     End Function
