@@ -32,7 +32,7 @@ Public Class TrayAndLinksTests
     End Sub
 
     <Fact>
-    Public Sub ImagesAndLicenceOpenTheirPages()
+    Public Sub ImagesLicenceAndSavedSongsOpenTheirPages()
         Assert.SkipUnless(Abre_URLs, "This Mono cannot shell-execute a URL, so the browser stand-in is never reached")
         Prepara()
         If File.Exists(Browser) Then File.Delete(Browser)
@@ -42,11 +42,14 @@ Public Class TrayAndLinksTests
         Clica(f.pic_superdownloads)
         Clica(f.bnt_licence)
         Clica(f.pic_paypal)
+        f.TabControl1.SelectedTab = f.TabPage3
+        f.Button2.PerformClick()
         Assert.True(Abriu("http://www.facebook.example/notiloo"))
         Assert.True(Abriu("http://twitter.example/notiloo"))
         Assert.True(Abriu("http://www.superdownloads.example/download/ytuber"))
         Assert.True(Abriu("http://www.fenmefen.example/notiloo/licence"))
         Assert.True(Abriu("http://www.paypal.example/donate?business=notiloo@fenmefen.example&item_name=Notiloo"))
+        Assert.True(Abriu(Pasta & "\Songs"))
         f.Close()
     End Sub
 

@@ -1,0 +1,66 @@
+'O player: estado, Stop/Play, Pause, Mute e a barra de uma musica (jobs 8 e 9)
+Public Class PlayerTests
+
+    <Fact>
+    Public Sub PlaysAStationAndActsOnThePlayer()
+        Prepara()
+        Dim p = Servidor()
+        Dim f = Abre()
+        f.lista.CurrentCell = f.lista.Rows(1).Cells(0)
+        Clica(f.lista, "OnDoubleClick")
+        Assert.Equal("http://stream.example/rfm", f.mp.URL)
+        Assert.True(Espera(Function() f.lbl_mpstatus.Text = "Playing"))
+        Assert.Equal("RFM", f.lbl_biterate.Text)
+        Assert.True(f.pic_playing.Visible)
+        Assert.False(f.pic_bufering.Visible)
+        Assert.Equal(11, f.btn_stop.ImageIndex)
+        Assert.False(f.btn_pause.Visible)
+        f.ToolStripMenuItem1.PerformClick()
+        Assert.Equal("Playing", f.lbl_mpstatus.Text)
+        f.btn_stop.PerformClick()
+        Assert.Equal("Stoped", f.lbl_mpstatus.Text)
+        Assert.Equal(10, f.btn_stop.ImageIndex)
+        Assert.False(f.pic_playing.Visible)
+        f.btn_stop.PerformClick()
+        Assert.True(Espera(Function() f.lbl_mpstatus.Text = "Playing"))
+        f.brn_mute.PerformClick()
+        Assert.True(f.mp.settings.mute)
+        Assert.Equal(9, f.brn_mute.ImageIndex)
+        f.brn_mute.PerformClick()
+        Assert.False(f.mp.settings.mute)
+        Assert.Equal(8, f.brn_mute.ImageIndex)
+        f.bntfav.PerformClick()
+        f.TabControl1.SelectedTab = f.TabPage2
+        f.favoritos.CurrentCell = f.favoritos.Rows(0).Cells(0)
+        f.ToolStripMenuItem4.PerformClick()
+        Assert.Equal("http://stream.example/rfm", f.mp.URL)
+        f.Close()
+        Para(p)
+    End Sub
+
+    <Fact>
+    Public Sub PausesASongAndMovesItsSeekBarAndTime()
+        Prepara()
+        Dim p = Servidor()
+        Dim f = Abre()
+        f.TabControl1.SelectedTab = f.TabPage3
+        f.txt_mp3.Text = "chuva"
+        f.btn_mp3.PerformClick()
+        Clica(f.mp3list, "OnDoubleClick")
+        Assert.True(Espera(Function() f.lbl_mpstatus.Text = "Playing"))
+        Assert.True(f.Timer1.Enabled)
+        f.mp.Ctlcontrols.currentPosition = 30
+        Assert.True(Espera(Function() f.lbl_tempo.Text.StartsWith("00:3"), 3))
+        Assert.Matches("^00:3[01] / 01:05$", f.lbl_tempo.Text)
+        Assert.InRange(f.seekbar.Value, 45, 47)
+        f.btn_pause.PerformClick()
+        Assert.Equal("Paused", f.lbl_mpstatus.Text)
+        Assert.Equal(13, f.btn_pause.ImageIndex)
+        Assert.Equal(10, f.btn_stop.ImageIndex)
+        f.btn_pause.PerformClick()
+        Assert.Equal("Playing", f.lbl_mpstatus.Text)
+        Assert.Equal(12, f.btn_pause.ImageIndex)
+        f.Close()
+        Para(p)
+    End Sub
+End Class
