@@ -13,9 +13,13 @@ Module Ajuda
     Public Proxy As String
     Private WithEvents relogio As Timer
 
+    Private ReadOnly servidores As New List(Of Process)
+
     Sub New()
         Environment.SetEnvironmentVariable("PATH", Pasta & ":" & Environment.GetEnvironmentVariable("PATH"))
         Environment.SetEnvironmentVariable("XDG_OPEN_LOG", Browser)
+        'Um teste que falha nao chega a parar o seu servidor: param todos no fim
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() servidores.Where(Function(s) Not s.HasExited).ToList().ForEach(Sub(s) s.Kill())
     End Sub
 
     'Estacoes de Portugal e Espanha, radio.ini com Portugal por omissao e favoritos vazios
@@ -81,6 +85,7 @@ Module Ajuda
         livre.Stop()
         Dim p As Process = Process.Start(New ProcessStartInfo("mono", String.Join(" ", Path.Combine(Pasta, "StubServer.exe"), porta, versao, versaoEstacoes)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         p.StandardOutput.ReadLine()
+        servidores.Add(p)
         Proxy = "http://127.0.0.1:" & porta
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy(Proxy)
         If File.Exists(Path.Combine(Pasta, "reports.log")) Then File.Delete(Path.Combine(Pasta, "reports.log"))

@@ -1,6 +1,6 @@
 Imports System.IO
 
-'Estacoes por pais, pais por omissao, pesquisa, generos e favoritos (jobs 4, 5, 6, 7 e 12)
+'Estacoes por pais, pais por omissao, pesquisa, generos, favoritos e reports (jobs 4 a 7, 11 e 12)
 Public Class StationsTests
 
     Private Function Nomes(ByVal f As Notiloo.Form1) As String()
@@ -89,6 +89,20 @@ Public Class StationsTests
         Assert.Equal("Rádio Comercial", f.favoritos.Rows(0).Cells(0).Value)
         Assert.Equal("http://comercial.example", f.favoritos.Rows(0).Cells(3).Value)
         Assert.Equal("Total Favorites: 1", f.lbl_fav.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ReportsANonWorkingStationAfterAYes()
+        Prepara()
+        Dim f = Abre()
+        f.lista.CurrentCell = f.lista.Rows(1).Cells(0)
+        Resposta = DialogResult.No
+        f.ToolStripMenuItem9.PerformClick()
+        Assert.Equal(1, Mensagens.Count)
+        Resposta = DialogResult.Yes
+        f.ToolStripMenuItem9.PerformClick()
+        Assert.Equal({"RFM", "Portugal"}, Mensagens.Skip(2))
         f.Close()
     End Sub
 
