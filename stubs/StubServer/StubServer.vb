@@ -35,7 +35,9 @@ Module StubServer
         Using cliente
             Dim c As New Resposta With {.Fluxo = cliente.GetStream()}
             Dim leitor As New StreamReader(c.Fluxo, Encoding.ASCII)
-            Dim pedido As String() = leitor.ReadLine().Split(" "c)
+            Dim linha As String = leitor.ReadLine()
+            If linha Is Nothing Then Exit Sub 'ligacao fechada sem pedido
+            Dim pedido As String() = linha.Split(" "c)
             Dim host As String = ""
             Dim cabecalho As String = leitor.ReadLine()
             Do While cabecalho <> ""
