@@ -177,7 +177,7 @@ Partial Public Class Form1
         For Each line In lines
             splitstrings = line.Split(New [Char]() {","c})
 
-            splitstrings(4) = splitstrings(4).Replace(SimpleCrypt("-"), SimpleCrypt(", "))
+            splitstrings(4) = splitstrings(4).Replace("-", ", ")
             favoritos.Rows.Add(SimpleCrypt(splitstrings(0)), SimpleCrypt(splitstrings(1)), SimpleCrypt(splitstrings(2)), SimpleCrypt(splitstrings(3)), SimpleCrypt(splitstrings(4)))
         Next
 
