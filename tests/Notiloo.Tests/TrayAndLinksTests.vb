@@ -3,7 +3,7 @@ Imports System.IO
 'Sites das estacoes, ligacoes das imagens e a tray (jobs 10, 16 e 20)
 Public Class TrayAndLinksTests
 
-    'O Mono 6.8 encontra o xdg-open mas nao o chega a correr: Process.Start de um URL falha
+    'O Mono 6.8 encontra o xdg-open mas devolve a falha da primeira tentativa: Process.Start de um URL falha
     Private Shared ReadOnly Abre_URLs As Boolean = Testa()
 
     Private Shared Function Testa() As Boolean
