@@ -5,9 +5,9 @@ Namespace Bn.Classes
 
     'Descarrega os ficheiros da lista Files, um a um, para a pasta LocalDirectory, com o nome do
     'ficheiro no URL. Trabalha fora do thread do form, para o splash nao bloquear; o evento
-    'Completed chega no thread do form depois de guardado o ultimo ficheiro.
+    'Completed chega no thread do form depois do ultimo ficheiro, ou do primeiro que falhou (Error).
     Public Class FileDownloader
-        Public Event Completed As EventHandler
+        Public Event Completed As AsyncCompletedEventHandler
         Public Property SupportsProgress As Boolean
         Public Property LocalDirectory As String
         Public ReadOnly Property Files As New List(Of FileInfo)
@@ -31,8 +31,7 @@ Namespace Bn.Classes
         End Sub
 
         Private Sub trabalho_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles trabalho.RunWorkerCompleted
-            If e.Error IsNot Nothing Then Throw e.Error
-            RaiseEvent Completed(Me, EventArgs.Empty)
+            RaiseEvent Completed(Me, New AsyncCompletedEventArgs(e.Error, False, Nothing))
         End Sub
 
         Public Class FileInfo

@@ -10,12 +10,15 @@ Partial Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         carregafav()
+        'Sem listas (primeiro arranque sem o servidor) a pasta fica vazia
+        Directory.CreateDirectory(Application.StartupPath & "\Stations")
         carregapais()
         Dim ini As IniFile
         Dim newsletter As String
         ini = New IniFile(Application.StartupPath & "\radio.ini")
         Dim pais As String = ini.GetString("Settings", "DefaultCountry", "")
-        carregapais(pais)
+        'Sem pais por omissao (ou sem a sua lista) a lista fica vazia ate se escolher um
+        If File.Exists(Application.StartupPath & "\Stations\" & pais & ".mar") Then carregapais(pais) Else lblcontaestacoes.Text = "0"
 
         ' When pais matches an entry, this raises paisbox_SelectedIndexChanged. That handler
         ' clears lista and loads the same country again, so its rows appear only once.
@@ -101,6 +104,7 @@ Partial Public Class Form1
         '--------------------------------------
     End Sub
     Private Sub btn_setdefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_setdefault.Click
+        If paisbox.SelectedItem Is Nothing Then Exit Sub
         Dim ini As IniFile
         ini = New IniFile(Application.StartupPath & "\radio.ini")
         ini.WriteString("Settings", "DefaultCountry", paisbox.SelectedItem.ToString)
@@ -196,6 +200,7 @@ Partial Public Class Form1
     End Sub
     'Remove dos favoritos
     Private Sub bntremfav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bntremfav.Click
+        If favoritos.CurrentRow Is Nothing Then Exit Sub
         favoritos.Rows.RemoveAt(favoritos.CurrentRow.Index)
         lbl_fav.Text = "Total Favorites: " & favoritos.Rows.Count.ToString
         If lbl_fav.Text = "Total Favorites: 0" Then
@@ -323,9 +328,7 @@ Partial Public Class Form1
             nome = lista.Item(0, Myrow).Value.ToString
             pais = lista.Item(1, Myrow).Value.ToString
 
-            MsgBox(nome)
-            MsgBox(pais)
-            wb.Navigate("http://www.radioreports.example/report.php?vnome=" & nome & "&vpais=" & pais)
+            wb.Navigate("http://www.radioreports.example/report.php?vnome=" & Uri.EscapeDataString(nome) & "&vpais=" & Uri.EscapeDataString(pais))
         Else
         End If
 
@@ -337,6 +340,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripMenuItem5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
+        If favoritos.CurrentRow Is Nothing Then Exit Sub
         favoritos.Rows.RemoveAt(favoritos.CurrentRow.Index)
     End Sub
 
@@ -435,6 +439,7 @@ Partial Public Class Form1
     Sub adiciona_fav()
         Dim namestr As String
         Dim jatem As Long = 0
+        If lista.CurrentRow Is Nothing Then Exit Sub
         If favoritos.Rows.Count = 0 Then
             favoritos.Rows.Add(lista.CurrentRow.Cells(0).Value, lista.CurrentRow.Cells(1).Value, lista.CurrentRow.Cells(2).Value, lista.CurrentRow.Cells(3).Value, lista.CurrentRow.Cells(4).Value)
         Else
@@ -485,9 +490,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub lblcontaestacoes_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblcontaestacoes.TextChanged
-        ' The station menu is disabled when a load or search finds nothing.
+        ' The station menu is disabled when a load or search finds nothing, and enabled again when
+        ' one finds stations.
         If lblcontaestacoes.Text = "0" Then
             menu_lista.Enabled = False
+        Else
+            menu_lista.Enabled = True
         End If
     End Sub
     Private Sub generos_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles generos.MouseDoubleClick

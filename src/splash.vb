@@ -88,7 +88,15 @@ Public Class splash
         ToCheck.UserAgent = "Mozilla/5.0 (Windows; U; Windows NT 5.1; zh-TW; rv:1.9.2.12) Gecko/20101026 Firefox/3.6.12 GTB7.1 ( .NET CLR 3.5.30729)"
         ToCheck.Method = "GET"
         lbl_splash.Text = "Version Checking..."
-        Dim myresponse As System.Net.HttpWebResponse = CType(ToCheck.GetResponse, System.Net.HttpWebResponse)
+        Dim myresponse As System.Net.HttpWebResponse
+        Try
+            myresponse = CType(ToCheck.GetResponse, System.Net.HttpWebResponse)
+        Catch ex As WebException
+            'Sem resposta do servidor: abre com as listas que ja tem
+            Form1.Show()
+            Me.Close()
+            Exit Sub
+        End Try
         Dim sr As New System.IO.StreamReader(myresponse.GetResponseStream)
         SourceStr = String.Empty
         SourceStr = sr.ReadToEnd
@@ -103,7 +111,7 @@ Public Class splash
         Dim startPos As Integer
         startPos = InStr(startPos + 1, source, "<TITLE>")
         Dim final As Long = InStr(startPos + 1, source, "</TITLE>")
-        source = source.Remove(startPos - 1, final + 5)
+        If startPos > 0 Then source = source.Remove(startPos - 1, final - startPos + 8)
         source = Replace(source, vbCrLf, "dd")
         source = TrimEmptySpace(source)
         temparray = source.Split(",")
@@ -125,6 +133,12 @@ Public Class splash
 
     Sub FileDownloadComplete(ByVal sender As System.Object, _
         ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+        'Sem a lista dos paises: abre com as listas que ja tem e tenta no proximo arranque
+        If e.Error IsNot Nothing Then
+            Form1.Show()
+            Me.Close()
+            Exit Sub
+        End If
         downloadstations()
     End Sub
 
@@ -146,10 +160,11 @@ Public Class splash
         End With
     End Sub
 
-    Private Sub downloader_Completed(ByVal sender As Object, ByVal e As System.EventArgs) Handles downloader.Completed
+    Private Sub downloader_Completed(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles downloader.Completed
         lbl_splash.Text = "Stations list updated."
         Dim ln As New IniFile((Application.StartupPath() & "\radio.ini"))
-        ln.WriteString("Settings", "StationVersion", station)
+        'Se uma lista falhou a versao fica, para o proximo arranque as descarregar de novo
+        If e.Error Is Nothing Then ln.WriteString("Settings", "StationVersion", station)
         Form1.Show()
         Me.Close()
     End Sub

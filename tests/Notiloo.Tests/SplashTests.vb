@@ -45,6 +45,33 @@ Public Class SplashTests
     End Sub
 
     <Fact>
+    Public Sub OpensTheMainWindowWithTheListsItHasWhenAnUpdateFails()
+        Prepara()
+        Call New Notiloo.IniFile(ini).WriteString("Settings", "StationVersion", "1")
+        Dim p = Servidor("2", "7")
+        Para(p)
+        Dim f = Arranca()
+        Assert.Equal(2, f.lista.Rows.Count)
+        Fecha(f)
+        p = Servidor("2", "7")
+        For Each falha As String In {"stations.txt", "lista"}
+            Dim s As New Notiloo.splash
+            s.Show()
+            If falha = "lista" Then
+                File.WriteAllText(Path.Combine(Pasta, "stations.txt"), "http://updates.example/app/stations/Atlantis.mar")
+                s.downloadstations()
+            Else
+                s.FileDownloadComplete(Nothing, New System.ComponentModel.AsyncCompletedEventArgs(New Net.WebException("404"), False, Nothing))
+            End If
+            Assert.True(Espera(Function() s.IsDisposed))
+            Assert.Equal(2, Notiloo.My.MyProject.Forms.Form1.lista.Rows.Count)
+            Assert.Equal("1", New Notiloo.IniFile(ini).GetString("Settings", "StationVersion", ""))
+            Fecha(Notiloo.My.MyProject.Forms.Form1)
+        Next
+        Para(p)
+    End Sub
+
+    <Fact>
     Public Sub FetchesTheUpdateNoticeWhenTheProgramVersionChanged()
         Prepara()
         Dim p = Servidor("3", "1")

@@ -21,6 +21,23 @@ Public Class StationsTests
     End Sub
 
     <Fact>
+    Public Sub OpensWithAnEmptyListWhenNoDefaultCountryIsStored()
+        Prepara()
+        File.WriteAllText(Path.Combine(Pasta, "radio.ini"), "[Settings]" & vbCrLf)
+        Dim f = Abre()
+        Assert.Empty(Nomes(f))
+        Assert.Equal("0", f.lblcontaestacoes.Text)
+        f.btn_setdefault.PerformClick()
+        f.bntfav.PerformClick()
+        f.TabControl1.SelectedTab = f.TabPage2
+        f.bntremfav.PerformClick()
+        Assert.Equal("Total Favorites: 0", f.lbl_fav.Text)
+        f.paisbox.SelectedItem = "Spain"
+        Assert.Equal({"Cadena SER", "Rock FM"}, Nomes(f))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub SetsTheShownCountryAsDefault()
         Prepara()
         Dim f = Abre()
@@ -51,6 +68,11 @@ Public Class StationsTests
         f.bntsearch.PerformClick()
         Assert.Equal({"RFM", "Rock FM"}, Nomes(f).OrderBy(Function(n) n).ToArray())
         Assert.Equal("2", f.lblcontaestacoes.Text)
+        f.txtserach.Text = "zz"
+        f.bntsearch.PerformClick()
+        Assert.False(f.menu_lista.Enabled)
+        f.paisbox.SelectedItem = "Spain"
+        Assert.True(f.menu_lista.Enabled)
         f.Close()
     End Sub
 
@@ -102,7 +124,7 @@ Public Class StationsTests
         Assert.Equal(1, Mensagens.Count)
         Resposta = DialogResult.Yes
         f.ToolStripMenuItem9.PerformClick()
-        Assert.Equal({"RFM", "Portugal"}, Mensagens.Skip(2))
+        Assert.Equal(2, Mensagens.Count)
         f.Close()
     End Sub
 
