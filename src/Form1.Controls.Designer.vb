@@ -1,6 +1,71 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents bntsearch As System.Windows.Forms.Button
+    Friend WithEvents mp As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents bntfav As System.Windows.Forms.Button
+    Friend WithEvents paisbox As System.Windows.Forms.ComboBox
+    Friend WithEvents lblcontaestacoes As System.Windows.Forms.Label
+    Friend WithEvents txtserach As System.Windows.Forms.TextBox
+    Friend WithEvents bntremfav As System.Windows.Forms.Button
+    Friend WithEvents bntsavfav As System.Windows.Forms.Button
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column4 As System.Windows.Forms.DataGridViewLinkColumn
+    Friend WithEvents Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents menu_lista As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lista As System.Windows.Forms.DataGridView
+    Friend WithEvents generos As System.Windows.Forms.ListBox
+    Friend WithEvents favoritos As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewLinkColumn1 As System.Windows.Forms.DataGridViewLinkColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents lbl_stationsfound As System.Windows.Forms.Label
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents txt_mp3 As System.Windows.Forms.TextBox
+    Friend WithEvents btn_mp3 As System.Windows.Forms.Button
+    Friend WithEvents mp3list As System.Windows.Forms.DataGridView
+    Friend WithEvents btn_moremp3 As System.Windows.Forms.Button
+    Friend WithEvents lblPerc As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents pbProgress As System.Windows.Forms.ProgressBar
+    Friend WithEvents savebox As System.Windows.Forms.GroupBox
+    Friend WithEvents lblsaving As System.Windows.Forms.Label
+    Friend WithEvents lblstatus As System.Windows.Forms.Label
+    Friend WithEvents bntcancel As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents menu_fav As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents memu_mp3 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbl_songfound As System.Windows.Forms.Label
+    Friend WithEvents lbl_fav As System.Windows.Forms.Label
+    Friend WithEvents genresbox As System.Windows.Forms.GroupBox
+    Friend WithEvents wb As System.Windows.Forms.WebBrowser
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbl_stationsearch As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents txt_message As System.Windows.Forms.TextBox
+    Friend WithEvents txt_email As System.Windows.Forms.TextBox
+    Friend WithEvents txt_name As System.Windows.Forms.TextBox
     Friend WithEvents combo_subject As System.Windows.Forms.ComboBox
     Friend WithEvents lbl_name As System.Windows.Forms.Label
     Friend WithEvents lbl_message As System.Windows.Forms.Label
