@@ -318,9 +318,7 @@ Partial Public Class Form1
                & "Report anyway?", _
                     MsgBoxStyle.YesNo, _
                     "Station Report")
-        ' MsgBox returns MsgBoxResult. Its Yes has the same value (6) as DialogResult.Yes, so this
-        ' comparison holds.
-        If result = DialogResult.Yes Then
+        If result = MsgBoxResult.Yes Then
             Dim Myrow As Integer
             Dim nome As String
             Dim pais As String
@@ -363,7 +361,7 @@ Partial Public Class Form1
             ' site without the report request that vai_site makes.
             Case 3
                 Myidstr = lista.Item(3, Myrow).Value.ToString
-                Dim p As Process = System.Diagnostics.Process.Start(Myidstr)
+                System.Diagnostics.Process.Start(Myidstr)
             Case Else
                 ' Asking for the station that is already playing returns early, so its stream is
                 ' not restarted.
@@ -372,7 +370,7 @@ Partial Public Class Form1
                 Else
                     mp.Ctlcontrols.stop()
                     Dim myurlstr As String
-                    myurlstr = (lista.Item(2, Myrow).Value.ToString)
+                    myurlstr = lista.Item(2, Myrow).Value.ToString
                     atocar = lista.Item(0, Myrow).Value.ToString
                     seekbar.Visible = False
                     lbl_tempo.Visible = False
@@ -395,14 +393,14 @@ Partial Public Class Form1
         Select Case favoritos.CurrentCellAddress.X
             Case 3
                 Myidstr = favoritos.Item(3, Myrow).Value.ToString
-                Dim p As Process = System.Diagnostics.Process.Start(Myidstr)
+                System.Diagnostics.Process.Start(Myidstr)
             Case Else
                 If favoritos.Item(0, Myrow).Value.ToString = atocar Then
                     Exit Sub
                 Else
                     mp.Ctlcontrols.stop()
                     Dim myurlstr As String
-                    myurlstr = (favoritos.Item(2, Myrow).Value.ToString)
+                    myurlstr = favoritos.Item(2, Myrow).Value.ToString
                     atocar = favoritos.Item(0, Myrow).Value.ToString
                     seekbar.Visible = False
                     lbl_tempo.Visible = False
@@ -459,7 +457,7 @@ Partial Public Class Form1
 
     Sub vai_site(ByVal surl As String)
         Dim fullurl As String = Nothing
-        Dim p As Process = System.Diagnostics.Process.Start(surl)
+        System.Diagnostics.Process.Start(surl)
         'Report URL
         surl = surl.Replace("http://", "")
         fullurl = "http://www.radioreports.example/vai.php?vsite=" & surl
@@ -471,22 +469,22 @@ Partial Public Class Form1
             e.SuppressKeyPress = True
             ' Queries shorter than two characters are ignored. SuppressKeyPress keeps Enter from
             ' reaching the text box.
-            If txtserach.Text.ToString.Length < 2 Then Return
-            If txtserach.Text.ToString = "" Then Return
+            If txtserach.Text.Length < 2 Then Return
+            If txtserach.Text = "" Then Return
 
             lista.Rows.Clear()
-            carregatudo(txtserach.Text.ToString)
+            carregatudo(txtserach.Text)
 
         End If
     End Sub
 
     Private Sub bntsearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bntsearch.Click
         ' Same two-character minimum as the Enter key in the search box.
-        If txtserach.Text.ToString.Length < 2 Then Return
-        If txtserach.Text.ToString = "" Then Return
+        If txtserach.Text.Length < 2 Then Return
+        If txtserach.Text = "" Then Return
 
         lista.Rows.Clear()
-        carregatudo(txtserach.Text.ToString)
+        carregatudo(txtserach.Text)
     End Sub
 
     Private Sub lblcontaestacoes_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblcontaestacoes.TextChanged
@@ -521,7 +519,7 @@ Partial Public Class Form1
                 genero = genero.Replace("- ", "")
                 ficheiro = SimpleCrypt(splitstrings(4))
 
-                If LCase(LCase(ficheiro)).Contains(LCase(genero)) Then
+                If LCase(ficheiro).Contains(LCase(genero)) Then
 
                     ficheiro = ficheiro.Replace("-", ", ")
 
@@ -536,15 +534,15 @@ Partial Public Class Form1
     Private Sub txt_mp3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_mp3.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
-            If txt_mp3.Text.ToString.Length < 2 Then Return
-            If txt_mp3.Text.ToString = "" Then Return
+            If txt_mp3.Text.Length < 2 Then Return
+            If txt_mp3.Text = "" Then Return
             vaimp3()
         End If
     End Sub
 
     Private Sub btn_mp3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_mp3.Click
-        If txt_mp3.Text.ToString.Length < 2 Then Return
-        If txt_mp3.Text.ToString = "" Then Return
+        If txt_mp3.Text.Length < 2 Then Return
+        If txt_mp3.Text = "" Then Return
         vaimp3()
     End Sub
 
@@ -575,8 +573,8 @@ Partial Public Class Form1
         ' A row with no value in column 3 has nothing to fetch. Otherwise columns 3, 1 and 2 are
         ' passed to getsong.
         If Mystring = "" Then Exit Sub
-        nameurlstr = (mp3list.CurrentRow.Cells(1).Value.ToString)
-        Myurlstr = (mp3list.CurrentRow.Cells(2).Value.ToString)
+        nameurlstr = mp3list.CurrentRow.Cells(1).Value.ToString
+        Myurlstr = mp3list.CurrentRow.Cells(2).Value.ToString
         getsong(Mystring, nameurlstr, Myurlstr)
     End Sub
 

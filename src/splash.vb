@@ -84,7 +84,6 @@ Public Class splash
 
     Private Sub start()
         Dim ToCheck As HttpWebRequest = CType(System.Net.WebRequest.Create("http://updates.example/app/ver.php"), System.Net.HttpWebRequest)
-        Dim SourceStr As String
         ToCheck.UserAgent = "Mozilla/5.0 (Windows; U; Windows NT 5.1; zh-TW; rv:1.9.2.12) Gecko/20101026 Firefox/3.6.12 GTB7.1 ( .NET CLR 3.5.30729)"
         ToCheck.Method = "GET"
         lbl_splash.Text = "Version Checking..."
@@ -98,10 +97,8 @@ Public Class splash
             Exit Sub
         End Try
         Dim sr As New System.IO.StreamReader(myresponse.GetResponseStream)
-        SourceStr = String.Empty
-        SourceStr = sr.ReadToEnd
+        source = sr.ReadToEnd
         myresponse.Close()
-        source = SourceStr
         source = source.Replace("<HTML>", "")
         source = source.Replace("<HEAD>", "")
         source = source.Replace("</HEAD>", "")
@@ -118,8 +115,8 @@ Public Class splash
         version = temparray(0)
         station = temparray(1)
         curversion = "2"
-        Dim ln As New IniFile((Application.StartupPath() & "\radio.ini"))
-        curstation = ln.GetString("Settings", "StationVersion", "")
+        Dim ini As New IniFile(Application.StartupPath() & "\radio.ini")
+        curstation = ini.GetString("Settings", "StationVersion", "")
         lbl_splash.Text = "Checking Stations Version..."
         validar()
     End Sub
@@ -162,9 +159,9 @@ Public Class splash
 
     Private Sub downloader_Completed(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles downloader.Completed
         lbl_splash.Text = "Stations list updated."
-        Dim ln As New IniFile((Application.StartupPath() & "\radio.ini"))
+        Dim ini As New IniFile(Application.StartupPath() & "\radio.ini")
         'Se uma lista falhou a versao fica, para o proximo arranque as descarregar de novo
-        If e.Error Is Nothing Then ln.WriteString("Settings", "StationVersion", station)
+        If e.Error Is Nothing Then ini.WriteString("Settings", "StationVersion", station)
         Form1.Show()
         Me.Close()
     End Sub
